@@ -320,7 +320,7 @@ Namespace DevExpress.XtraEditors
         Inherits PictureBox
 
         Private ReadOnly mProperties As New RepositoryItemPictureEdit(AddressOf ApplyProperties)
-        Private ReadOnly mToolTip As New ToolTip
+        Private ReadOnly mToolTip As New ToolTip With {.ShowAlways = True}
         Private mSuperTip As Utils.SuperToolTip
 
         Public ReadOnly Property Properties() As RepositoryItemPictureEdit

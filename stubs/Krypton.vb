@@ -169,8 +169,6 @@ Namespace ComponentFactory.Krypton.Toolkit
         Public Property HeaderVisibleSecondary() As Boolean = True
 
         Public Sub New()
-            Padding = New Padding(1, HeaderHeight, 1, 1)
-            mPanel.Dock = DockStyle.Fill
             mPanel.BackColor = Color.White
             Controls.Add(mPanel)
         End Sub
@@ -186,6 +184,14 @@ Namespace ComponentFactory.Krypton.Toolkit
                 Return mValuesPrimary
             End Get
         End Property
+
+        ''' <summary>
+        ''' Keeps the panel filling everything under the header, inside a one-pixel frame.
+        ''' </summary>
+        Protected Overrides Sub OnLayout(ByVal e As LayoutEventArgs)
+            mPanel.SetBounds(1, HeaderHeight, Math.Max(0, Width - 2), Math.Max(0, Height - HeaderHeight - 1))
+            MyBase.OnLayout(e)
+        End Sub
 
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
             e.Graphics.DrawRectangle(Pens.SteelBlue, 0, 0, Width - 1, Height - 1)
