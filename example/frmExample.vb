@@ -34,30 +34,31 @@ Public Class frmExample
         lblColorChanged.Text = "ColorChanged: " & col.Name
     End Sub
 
-    Private Sub cmdAdvancedColor_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdAdvancedColor.Click
-        Dim picker As New RECore.RE_Controls.RE_RECoreAdvancedColorPicker
+    ''' <summary>
+    ''' Shows a picker on a dialog of its own, sized to it, and returns the dialog's Name once it is
+    ''' closed.
+    ''' </summary>
+    Private Function ShowOnOwnForm(ByVal picker As Control, ByVal name As String, ByVal title As String) As String
         Using frm As New Form
-            frm.Name = "frmAdvancedColor"
-            frm.Text = "Farbe wählen"
+            frm.Name = name
+            frm.Text = title
             frm.FormBorderStyle = FormBorderStyle.FixedToolWindow
             frm.StartPosition = FormStartPosition.CenterParent
             frm.ClientSize = picker.Size
             frm.Controls.Add(picker)
             frm.ShowDialog(Me)
-            lblPicked.Text = "Name: " & frm.Name & "  |  PickedColor: " & picker.PickedColor
+            Return frm.Name
         End Using
+    End Function
+
+    Private Sub cmdAdvancedColor_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdAdvancedColor.Click
+        Dim picker As New RECore.RE_Controls.RE_RECoreAdvancedColorPicker
+        Dim name As String = ShowOnOwnForm(picker, "frmAdvancedColor", "Farbe wählen")
+        lblPicked.Text = "Name: " & name & "  |  PickedColor: " & picker.PickedColor
     End Sub
 
     Private Sub cmdKeyCode_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdKeyCode.Click
-        Dim picker As New RECore.RE_Controls.RE_RECoreKeyCodePicker
-        Using frm As New Form
-            frm.Text = "Tastencode"
-            frm.FormBorderStyle = FormBorderStyle.FixedToolWindow
-            frm.StartPosition = FormStartPosition.CenterParent
-            frm.ClientSize = picker.Size
-            frm.Controls.Add(picker)
-            frm.ShowDialog(Me)
-        End Using
+        ShowOnOwnForm(New RECore.RE_Controls.RE_RECoreKeyCodePicker, "frmKeyCode", "Tastencode")
     End Sub
 
 #End Region
