@@ -24,14 +24,21 @@ Module TestHost
 
     ''' <summary>
     ''' Runs an action that opens a modal form and lets handle act on that form once it is open.
+    ''' A failure in handle closes the form and is thrown once the action has returned.
     ''' </summary>
     Sub WhileModal(ByVal opens As Action, ByVal name As String, ByVal handle As Action(Of Form))
+        Dim failure As Exception = Nothing
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
                                    For Each open As Form In Application.OpenForms
                                        If open.Name = name AndAlso open.Visible Then
                                            timer.Stop()
-                                           handle(open)
+                                           Try
+                                               handle(open)
+                                           Catch ex As Exception
+                                               failure = ex
+                                               open.Close()
+                                           End Try
                                            Exit For
                                        End If
                                    Next
@@ -39,5 +46,6 @@ Module TestHost
         timer.Start()
         opens()
         timer.Dispose()
+        If failure IsNot Nothing Then Throw failure
     End Sub
 End Module
