@@ -104,6 +104,10 @@ Public Class RECoreAdvancedColorPicker
         ' The box is read-only but still shows a caret. Windows creates the caret again whenever
         ' the box gets focus, so it is hidden here and again in GotFocus.
         HideCaret(txtActualColor.Handle.ToInt32)
+        ' Mono gives every text box a built-in edit menu that opens ahead of the ContextMenuStrip,
+        ' so it is removed here. On Windows ContextMenu is already Nothing.
+        txtActualColor.ContextMenu = Nothing
+        txtColorCode.ContextMenu = Nothing
         ToolTip.SetToolTip(cmdApply, "Übernehmen")
         ToolTip.SetToolTip(cmdCancel, "Abbrechen")
         ' BackColorChanged does not run for the designer's starting colour, so the code text is

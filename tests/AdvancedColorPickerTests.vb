@@ -51,6 +51,27 @@ Public Class AdvancedColorPickerTests
     End Sub
 
     <Fact>
+    Public Sub CopyMenuPutsTheCodesOnTheClipboard()
+        Dim picker As New RECore.RE_Controls.RE_RECoreAdvancedColorPicker
+        Using TestHost.Show(picker)
+            Dim box As TextBox = TestHost.Find(Of TextBox)(picker, "txtActualColor")
+            ' Mono keeps its built-in edit menu, which a right click opens ahead of the strip, in
+            ' Control.context_menu; the ContextMenu property hides it.
+            Dim builtInMenu = GetType(Control).GetField("context_menu", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+            Assert.Null(builtInMenu.GetValue(box))
+            Assert.Null(builtInMenu.GetValue(TestHost.Find(Of TextBox)(picker, "txtColorCode")))
+
+            ClickSwatch(picker, "picSD_Red")
+            box.ContextMenuStrip.Items("RGBCodeInZwischenablageKopierenToolStripMenuItem").PerformClick()
+            Assert.Equal("255,0,0,255", Clipboard.GetText())
+
+            ClickSwatch(picker, "picSD_Blue")
+            box.ContextMenuStrip.Items("HTMLCodeInZwischenablageKopierenToolStripMenuItem").PerformClick()
+            Assert.Equal("#0000FF", Clipboard.GetText())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub GetHTMLPadsColoursWithoutBlue()
         Dim picker As New RECore.RE_Controls.RE_RECoreAdvancedColorPicker
         Assert.Equal("#FF8000", picker.GetHTML(Color.FromArgb(255, 128, 0)))

@@ -16,6 +16,19 @@ Public Class KeyCodePickerTests
     End Sub
 
     <Fact>
+    Public Sub TabReachesKeyDownOfTheShownBox()
+        Dim picker As New RECore.RE_Controls.RE_RECoreKeyCodePicker
+        Using TestHost.Show(picker)
+            Dim box As TextBox = TestHost.Find(Of TextBox)(picker, "txtKeyCode")
+            ' Raising OnKeyDown skips the routing that lets Tab reach KeyDown only as an input key.
+            Dim isInputKey = GetType(TextBox).GetMethod("IsInputKey", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+            Assert.True(CBool(isInputKey.Invoke(box, New Object() {Keys.Tab})))
+            TestHost.Raise(box, "OnKeyDown", New KeyEventArgs(Keys.Tab))
+            Assert.Equal("Tastencode: 9  |   Taste: Tab", box.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub CloseButtonClosesTheForm()
         Dim picker As New RECore.RE_Controls.RE_RECoreKeyCodePicker
         Dim host As Form = TestHost.Show(picker)
