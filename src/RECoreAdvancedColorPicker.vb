@@ -72,6 +72,7 @@ Public Class RECoreAdvancedColorPicker
         Else
             OwnColor = False
         End If
+        m.Dispose()
     End Sub
 
     ''' <summary>

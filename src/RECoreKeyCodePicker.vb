@@ -43,7 +43,7 @@ Public Class RECoreKeyCodePicker
         End If
         ' SuppressKeyPress stops F10 from being passed on as a character.
         If e.KeyCode = Keys.F10 Then e.SuppressKeyPress = True
-        If e.KeyCode = Keys.Alt Then
+        If e.KeyCode = Keys.Menu Then
             txtKeyCode.Select()
             e.Handled = True
         End If

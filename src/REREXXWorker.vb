@@ -46,8 +46,9 @@ Public Class REREXXWorker
             If Me.ValidateFile = True Then
                 node.MoveToFirstChild()
                 node.MoveToFirstChild()
-                ' Skips the header element so the loop starts at the first entry.
-                node.MoveToNext()
+                ' Skips the header element so the loop starts at the first entry; a list without
+                ' entries gives no items.
+                If Not node.MoveToNext() Then Return New System.Windows.Forms.ListViewItem() {}
                 Do
                     Dim Subitem As Integer = 0
                     ReDim Preserve item(currentitem)

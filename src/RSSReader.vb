@@ -75,7 +75,13 @@ Module RSSReader
             ' With no resolver, DTDs and external entities referenced by the feed are not fetched.
             xmlDoc.XmlResolver = Nothing
 
-            xmlDoc.Load(rssStream)
+            ' Closing the response closes its stream and frees the connection, also when the
+            ' feed can't be parsed.
+            Try
+                xmlDoc.Load(rssStream)
+            Finally
+                response.Close()
+            End Try
 
             ' Stellt eine Liste der Nachrichteneinträge zurück
             Dim nodes As XmlNodeList = xmlDoc.SelectNodes("rss/channel/item")

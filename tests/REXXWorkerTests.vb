@@ -14,6 +14,9 @@ Public Class REXXWorkerTests
         Assert.Equal(2, items.Length)
         Assert.Equal(New String() {"Karte zeichnen", "hoch", "20.12.2026"}, items(0).SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(s) s.Text).ToArray)
         Assert.Equal(New String() {"Skript testen", "niedrig"}, items(1).SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(s) s.Text).ToArray)
+
+        Dim empty As New XPathDocument(New IO.StringReader("<rexx><header><name>Leer</name><version>0.1</version><type>tdl</type></header></rexx>"))
+        Assert.Empty(New REREXXWorker.TodoListWorker With {.Document = empty}.ReadAll())
     End Sub
 
     <Fact>

@@ -68,6 +68,12 @@ Public Class RSSReaderTests
         mReader.CurrentFeedPage = "Forums"
         Reload()
         Assert.Equal(New String() {"Wettbewerb"}, Rows().Select(Function(r) r.SubItems(1).Text).ToArray)
+
+        ' Each reload closes its response, so the next ones still get a connection.
+        For reloads As Integer = 1 To 3
+            Reload()
+            Assert.Equal(0, Rows()(0).ImageIndex)
+        Next
     End Sub
 
     <Fact>
