@@ -60,7 +60,7 @@ Public Class RECoreRSSReader
         ' it again and only the error row remains.
         lvwRSSFeed.Items.Clear()
 
-        Dim objItem As RssReader.NewsItem
+        Dim objItem As RSSReader.NewsItem
 
         Dim doc As New XmlDocument()
         If mCurrentRSSFeed = "RPGXP" Then
@@ -71,9 +71,9 @@ Public Class RECoreRSSReader
 
         Dim objs As ArrayList = Nothing
         If mCurrentRSSFeed = "RPGXP" Then
-            objs = RssReader.RssManager.ProcessNewsFeed("http://www.community-forum.example/pmf/rss.php?s=SESSION_ID")
+            objs = RSSReader.RssManager.ProcessNewsFeed("http://www.community-forum.example/pmf/rss.php?s=SESSION_ID")
         Else
-            objs = RssReader.RssManager.ProcessNewsFeed("http://forum.second-site.example/forum/index.php?act=rssout&id=2")
+            objs = RSSReader.RssManager.ProcessNewsFeed("http://forum.second-site.example/forum/index.php?act=rssout&id=2")
         End If
 
 

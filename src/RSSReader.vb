@@ -65,7 +65,7 @@ Module RSSReader
         ''' </summary>
         Public Shared Function ProcessNewsFeed(ByVal rssURL As String) As ArrayList
             'Verbindung zur Webpage herstellen
-            Dim obj2 As XmlNode
+            Dim childNode As XmlNode
             Dim request As WebRequest = WebRequest.Create(rssURL)
             Dim response As WebResponse = request.GetResponse()
 
@@ -88,38 +88,38 @@ Module RSSReader
 
             Dim objNewsItems As New ArrayList
 
-            For Each nodes1 As XmlNode In nodes
+            For Each itemNode As XmlNode In nodes
 
                 ' Ein neues Objekt der NewsItem-Klasse erstellen und alle Einträge binden
                 Dim objNewsItem As New NewsItem
                 ' Only the first matching child is read. A missing element yields "", so callers
                 ' never receive Nothing.
-                obj2 = nodes1.SelectSingleNode("title")
+                childNode = itemNode.SelectSingleNode("title")
 
-                If Not IsNothing(obj2) Then
+                If Not IsNothing(childNode) Then
                     ' InnerText has already decoded entities once, so this catches quotes that
                     ' were encoded twice.
-                    objNewsItem.Title = obj2.InnerText.Replace("&quot;", """")
+                    objNewsItem.Title = childNode.InnerText.Replace("&quot;", """")
                 Else
                     objNewsItem.Title = ""
                 End If
-                obj2 = nodes1.SelectSingleNode("link")
-                If Not IsNothing(obj2) Then
-                    objNewsItem.Link = obj2.InnerText
+                childNode = itemNode.SelectSingleNode("link")
+                If Not IsNothing(childNode) Then
+                    objNewsItem.Link = childNode.InnerText
                 Else
                     objNewsItem.Link = ""
                 End If
 
-                obj2 = nodes1.SelectSingleNode("description")
-                If Not IsNothing(obj2) Then
-                    objNewsItem.Description = obj2.InnerText
+                childNode = itemNode.SelectSingleNode("description")
+                If Not IsNothing(childNode) Then
+                    objNewsItem.Description = childNode.InnerText
                 Else
                     objNewsItem.Description = ""
                 End If
 
-                obj2 = nodes1.SelectSingleNode("pubDate")
-                If Not IsNothing(obj2) Then
-                    objNewsItem.mdate = obj2.InnerText
+                childNode = itemNode.SelectSingleNode("pubDate")
+                If Not IsNothing(childNode) Then
+                    objNewsItem.mdate = childNode.InnerText
                 Else
                     objNewsItem.mdate = ""
                 End If
