@@ -28,14 +28,14 @@ Public Class RECoreAdvancedColorPicker
     ''' must sit on a form. Name is set before Close, and Dispose comes last, so the Disposed
     ''' handler still sees Cancel as False and stores PickedColor.
     ''' </summary>
-    Private Sub picApply_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdApply.Click
+    Private Sub cmdApply_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdApply.Click
         Dim f As Form = ParentForm()
         f.Name = txtActualColor.BackColor.R & "," & txtActualColor.BackColor.G & "," & txtActualColor.BackColor.B & ",255"
         Me.ParentForm.Close()
         Me.Dispose()
     End Sub
 
-    Private Sub picCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
+    Private Sub cmdCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
         ' This must be set before Dispose so that the Disposed handler leaves PickedColor at its
         ' earlier value.
         Cancel = True

@@ -34,15 +34,15 @@ Friend Class frmOwnColor
         Me.Close()
     End Sub
 
-    Private Sub trbRed_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbeRed.ValueChanged
+    Private Sub tbeRed_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbeRed.ValueChanged
         picPreview.BackColor = Color.FromArgb(255, tbeRed.Value, tbeGreen.Value, tbeBlue.Value)
     End Sub
 
-    Private Sub trbGreen_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbeGreen.ValueChanged
+    Private Sub tbeGreen_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbeGreen.ValueChanged
         picPreview.BackColor = Color.FromArgb(255, tbeRed.Value, tbeGreen.Value, tbeBlue.Value)
     End Sub
 
-    Private Sub trbBlue_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbeBlue.ValueChanged
+    Private Sub tbeBlue_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbeBlue.ValueChanged
         picPreview.BackColor = Color.FromArgb(255, tbeRed.Value, tbeGreen.Value, tbeBlue.Value)
     End Sub
 
@@ -50,7 +50,7 @@ Friend Class frmOwnColor
         Me.clrKnownColors.Color = picPreview.BackColor
     End Sub
 
-    Private Sub ColorEdit1_Closed(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ClosedEventArgs) Handles clrKnownColors.Closed
+    Private Sub clrKnownColors_Closed(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ClosedEventArgs) Handles clrKnownColors.Closed
         Me.picPreview.BackColor = Color.FromArgb(clrKnownColors.Color.R, clrKnownColors.Color.G, clrKnownColors.Color.B)
         ' Each slider assignment fires ValueChanged and rebuilds the preview from all three
         ' sliders. The chosen colour only holds again once blue is set too.
