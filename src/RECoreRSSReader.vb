@@ -11,7 +11,7 @@ Public Class RECoreRSSReader
     ''' selects the second forum's feed.
     ''' </summary>
     Private mCurrentRSSFeed As String = "Forums"
-    Private Items As Boolean = False
+    Private mHasItems As Boolean = False
 #End Region
 
 #Region "Methods"
@@ -50,7 +50,7 @@ Public Class RECoreRSSReader
             item.ForeColor = Color.Red
             item.Font = boldFont
             lvwRSSFeed.Items.Add(item)
-            Items = False
+            mHasItems = False
         End Try
     End Sub
 
@@ -106,7 +106,7 @@ Public Class RECoreRSSReader
         Next
 
         pgrReadingRSS.Value = 0
-        Items = True
+        mHasItems = True
     End Sub
 
     Private Sub ShowFeedDetails()

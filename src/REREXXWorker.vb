@@ -83,9 +83,9 @@ Public Class REREXXWorker
             Try
 
                 Dim node As System.Xml.XPath.XPathNavigator
-                Dim magic As New REREXXWorker
+                Dim rexxWorker As New REREXXWorker
                 node = Document.CreateNavigator()
-                If magic.ValidateInterpreter(Document) = True Then
+                If rexxWorker.ValidateInterpreter(Document) = True Then
                     node.MoveToFirstChild()
                     node.MoveToFirstChild()
                     node.MoveToFirstChild()

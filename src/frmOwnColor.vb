@@ -7,20 +7,20 @@ Friend Class frmOwnColor
     End Sub
 
     Public Function GetHTML(ByVal cColor As Color) As String
-        Dim i As String
+        Dim sHex As String
         Dim HC1 As String
         Dim HC2 As String
         Dim HC3 As String
         ' ToWin32 packs the colour as BBGGRR, so the hex digits come out in reverse order.
         ' Example: pure red gives "FF", padded to "0000FF", then swapped to "#FF0000".
-        i = Hex(ColorTranslator.ToWin32(cColor))
+        sHex = Hex(ColorTranslator.ToWin32(cColor))
         ' Hex drops leading zeros, so pad back to six digits before slicing the byte pairs.
-        Do Until Len(i) = 6
-            i = 0 & i
+        Do Until Len(sHex) = 6
+            sHex = 0 & sHex
         Loop
-        HC1 = Mid(i, 1, 2)
-        HC2 = Mid(i, 3, 2)
-        HC3 = Mid(i, 5, 2)
+        HC1 = Mid(sHex, 1, 2)
+        HC2 = Mid(sHex, 3, 2)
+        HC3 = Mid(sHex, 5, 2)
         GetHTML = "#" & HC3 & HC2 & HC1
     End Function
 
