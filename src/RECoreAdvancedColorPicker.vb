@@ -29,8 +29,7 @@ Public Class RECoreAdvancedColorPicker
     ''' handler still sees Cancel as False and stores PickedColor.
     ''' </summary>
     Private Sub cmdApply_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdApply.Click
-        Dim f As Form = ParentForm()
-        f.Name = txtActualColor.BackColor.R & "," & txtActualColor.BackColor.G & "," & txtActualColor.BackColor.B & ",255"
+        Me.ParentForm.Name = txtActualColor.BackColor.R & "," & txtActualColor.BackColor.G & "," & txtActualColor.BackColor.B & ",255"
         Me.ParentForm.Close()
         Me.Dispose()
     End Sub

@@ -27,7 +27,7 @@ Public Class RECore
     End Class
     Public Class RE_Controls
         <System.ComponentModel.ToolboxItem(False)> _
-Public Class RE_RECoreColorPicker
+        Public Class RE_RECoreColorPicker
             Inherits RECoreColorPicker
         End Class
         <System.ComponentModel.ToolboxItem(False)> _
