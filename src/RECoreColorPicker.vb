@@ -82,11 +82,10 @@ Public Class RECoreColorPicker
 
 #Region "functions"
     Private Sub GetKnownColor()
-        Dim kc As KnownColor
         Dim i As Integer
-        ' The kc variable only supplies the enum type. strColor must stay index-aligned with the
-        ' combo items, because ColorItem looks names up by item index.
-        strColor = System.Enum.GetNames(kc.GetType())
+        ' strColor must stay index-aligned with the combo items, because ColorItem looks names up
+        ' by item index.
+        strColor = System.Enum.GetNames(GetType(KnownColor))
         For i = 0 To strColor.GetUpperBound(0)
             Me.cmbColor.Items.Add(strColor(i))
         Next
